@@ -40,11 +40,15 @@ Public Class arrayListForm
     End Sub
 
     Private Sub btnInsertBook_Click(sender As Object, e As EventArgs) Handles btnInsertBook.Click
+        Dim location As Integer
+        ' Insert accepts 0 through Count, where Count appends, e.g. 3 with three books adds a fourth.
+        If Not Integer.TryParse(txtLocation.Text, location) OrElse location < 0 OrElse location > kidsBooks.Count Then
+            MessageBox.Show("Not a valid location")
+            Exit Sub
+        End If
         displayInfo = ""
         lstShow.Items.Clear()
-        ' Empty or non-numeric location text makes CType throw. Insert accepts 0 through Count,
-        ' where Count appends, e.g. 3 with three books adds a fourth.
-        kidsBooks.Insert(CType(txtLocation.Text, Integer), txtBookToInsert.Text)
+        kidsBooks.Insert(location, txtBookToInsert.Text)
         For Each val As String In kidsBooks
             displayInfo &= val & vbNewLine
             lstShow.Items.Add(val)
@@ -66,10 +70,15 @@ Public Class arrayListForm
     End Sub
 
     Private Sub btnIndexRemove_Click(sender As Object, e As EventArgs) Handles btnIndexRemove.Click
+        Dim index As Integer
+        ' RemoveAt accepts only 0 through Count - 1, so 3 is refused when three books remain.
+        If Not Integer.TryParse(txtIndexRemove.Text, index) OrElse index < 0 OrElse index >= kidsBooks.Count Then
+            MessageBox.Show("Not a valid index")
+            Exit Sub
+        End If
         displayInfo = ""
         lstShow.Items.Clear()
-        ' RemoveAt accepts only 0 through Count - 1, so 3 throws when three books remain.
-        kidsBooks.RemoveAt(CType(txtIndexRemove.Text, Integer))
+        kidsBooks.RemoveAt(index)
         For Each val As String In kidsBooks
             displayInfo &= val & vbNewLine
             lstShow.Items.Add(val)

@@ -31,8 +31,11 @@ Public Class arrayListFormTests
                 Next
             End Sub
         timer.Start()
-        CType(form.Controls(buttonName), Button).PerformClick()
-        timer.Dispose()
+        Try
+            CType(form.Controls(buttonName), Button).PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
         Return text
     End Function
 
@@ -62,6 +65,10 @@ Public Class arrayListFormTests
         Type("txtLocation", "1")
         AssertShown(Click("btnInsertBook"), Knight, "Charlotte's Web", Fox, WinnDixie)
         Type("txtBookToInsert", "Stuart Little")
+        Type("txtLocation", "")
+        Assert.Equal("Not a valid location", Click("btnInsertBook"))
+        Type("txtLocation", "5")
+        Assert.Equal("Not a valid location", Click("btnInsertBook"))
         Type("txtLocation", "4")
         AssertShown(Click("btnInsertBook"), Knight, "Charlotte's Web", Fox, WinnDixie, "Stuart Little")
     End Sub
@@ -76,6 +83,10 @@ Public Class arrayListFormTests
 
     <Fact>
     Public Sub RemoveBookByIndexDropsTheBookAtThatIndex()
+        Type("txtIndexRemove", "x")
+        Assert.Equal("Not a valid index", Click("btnIndexRemove"))
+        Type("txtIndexRemove", "3")
+        Assert.Equal("Not a valid index", Click("btnIndexRemove"))
         Type("txtIndexRemove", "0")
         AssertShown(Click("btnIndexRemove"), Fox, WinnDixie)
     End Sub
