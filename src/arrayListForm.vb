@@ -101,10 +101,10 @@ Public Class arrayListForm
     End Sub
 
     Private Sub btnFindifthere_Click(sender As Object, e As EventArgs) Handles btnFindifthere.Click
-        Dim thebook As Boolean
+        Dim bookFound As Boolean
         ' This reads the same box as the index lookup, so both buttons test one title.
-        thebook = kidsBooks.Contains(txtBooktofind.Text)
-        If thebook Then
+        bookFound = kidsBooks.Contains(txtBooktofind.Text)
+        If bookFound Then
             MessageBox.Show("Found")
         Else
             MessageBox.Show("Not Found")
